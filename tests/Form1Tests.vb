@@ -1,7 +1,3 @@
-Imports System.Windows.Forms
-Imports Microsoft.Win32
-Imports Xunit
-
 Public Class Form1Tests
     Private Const SubKeyName As String = "System\State\Connectivity"
     Private Const KeyName As String = "HKEY_LOCAL_MACHINE\" & SubKeyName
