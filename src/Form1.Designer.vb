@@ -14,7 +14,7 @@ Partial Class Form1
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    Private Quit As System.Windows.Forms.MainMenu
+    Private MainMenu1 As System.Windows.Forms.MainMenu
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -22,7 +22,7 @@ Partial Class Form1
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
-        Me.Quit = New System.Windows.Forms.MainMenu()
+        Me.MainMenu1 = New System.Windows.Forms.MainMenu()
         Me.MenuItem1 = New System.Windows.Forms.MenuItem()
         Me.RadioButton1 = New System.Windows.Forms.RadioButton()
         Me.Form1BindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
@@ -30,9 +30,9 @@ Partial Class Form1
         CType(Me.Form1BindingSource1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
-        'Quit
+        'MainMenu1
         '
-        Me.Quit.MenuItems.Add(Me.MenuItem1)
+        Me.MainMenu1.MenuItems.Add(Me.MenuItem1)
         '
         'MenuItem1
         '
@@ -68,7 +68,7 @@ Partial Class Form1
         Me.ClientSize = New System.Drawing.Size(240, 268)
         Me.Controls.Add(Me.RadioButton2)
         Me.Controls.Add(Me.RadioButton1)
-        Me.Menu = Me.Quit
+        Me.Menu = Me.MainMenu1
         Me.Name = "Form1"
         Me.Text = "Авто Lockscreen"
         CType(Me.Form1BindingSource1, System.ComponentModel.ISupportInitialize).EndInit()
